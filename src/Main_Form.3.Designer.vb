@@ -1,0 +1,52 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RightClickMenuIEDisabled As System.Windows.Forms.Button
+    Friend WithEvents RepairWindowsDefender As System.Windows.Forms.Button
+    Friend WithEvents DeviceManagerIsNot As System.Windows.Forms.Button
+    Friend WithEvents SystemRestoreHasBeen As System.Windows.Forms.Button
+    Friend WithEvents ResetWindowsSearch As System.Windows.Forms.Button
+    Friend WithEvents EnableMMCSnap As System.Windows.Forms.Button
+    Friend WithEvents RegistryEditorHasBeen As System.Windows.Forms.Button
+    Friend WithEvents CommandPromptHasBeen As System.Windows.Forms.Button
+    Friend WithEvents TaskManagerHasBeen As System.Windows.Forms.Button
+    Friend WithEvents AeroNotWorking As System.Windows.Forms.Button
+    Friend WithEvents RestoreStickyNotes As System.Windows.Forms.Button
+    Friend WithEvents EnableHibernate As System.Windows.Forms.Button
+    Friend WithEvents FixCorruptedDesktopIcons As System.Windows.Forms.Button
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TaskbarJumplist As System.Windows.Forms.Button
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents ResetRecycleBin As System.Windows.Forms.Button
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents CDDriveOrDVD As System.Windows.Forms.Button
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents ResetIE As System.Windows.Forms.Button
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents RuntimeErrors As System.Windows.Forms.Button
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents OptimizeIE As System.Windows.Forms.Button
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Side_Troubleshooting As System.Windows.Forms.LinkLabel
+    Friend WithEvents Troubleshooting As System.Windows.Forms.TabPage
+    Friend WithEvents PlayingAudio As System.Windows.Forms.Button
+    Friend WithEvents RecordingAudio As System.Windows.Forms.Button
+    Friend WithEvents HardwareAndDevices As System.Windows.Forms.Button
+    Friend WithEvents InternetConnections As System.Windows.Forms.Button
+    Friend WithEvents NetworkAdapter As System.Windows.Forms.Button
+    Friend WithEvents Homegroup As System.Windows.Forms.Button
+    Friend WithEvents SharedFolders As System.Windows.Forms.Button
+    Friend WithEvents WMPDVD As System.Windows.Forms.Button
+    Friend WithEvents WMPLibrary As System.Windows.Forms.Button
+    Friend WithEvents WMPSettings As System.Windows.Forms.Button
+    Friend WithEvents Printer As System.Windows.Forms.Button
+    Friend WithEvents Power As System.Windows.Forms.Button
+    Friend WithEvents SystemMaintenence As System.Windows.Forms.Button
+    Friend WithEvents IESafety As System.Windows.Forms.Button
+    Friend WithEvents IEPerformance As System.Windows.Forms.Button
+    Friend WithEvents IncomingConnections As System.Windows.Forms.Button
+    Friend WithEvents ActionCenterAnd As System.Windows.Forms.Button
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents ClassNotRegistred As System.Windows.Forms.Button
+End Class

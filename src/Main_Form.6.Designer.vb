@@ -1,0 +1,62 @@
+Partial Class Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents memory_totalram As TextBox
+    Friend WithEvents Label65 As Label
+    Friend WithEvents memory_Speed As TextBox
+    Friend WithEvents Label66 As Label
+    Friend WithEvents memory_availableRAM As TextBox
+    Friend WithEvents Label67 As Label
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents display_resolution As TextBox
+    Friend WithEvents Label68 As Label
+    Friend WithEvents processor_LogicalProcessors As TextBox
+    Friend WithEvents Label69 As Label
+    Friend WithEvents Display_Graphicscard As TextBox
+    Friend WithEvents Label70 As Label
+    Friend WithEvents Display_monitortype As TextBox
+    Friend WithEvents Label71 As Label
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents reregisterapps As ButtonExtended.CommandLink
+    Friend WithEvents ram As Label
+    Friend WithEvents bit1 As Label
+    Friend WithEvents processor As Label
+    Friend WithEvents CommandLink1 As ButtonExtended.CommandLink
+    Friend WithEvents Label72 As Label
+    Friend WithEvents MaxRefreshRate As TextBox
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Changelog As LinkLabel
+    Friend WithEvents WindowsStore As TabPage
+    Friend WithEvents SomethingHappened As Button
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Button47 As Button
+    Friend WithEvents TheApplicationsWasNotInstalled As Button
+    Friend WithEvents Button49 As Button
+    Friend WithEvents Label16 As Label
+    Friend WithEvents ClearStoreCache As Button
+    Friend WithEvents Button48 As Button
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Button46 As Button
+    Friend WithEvents MultipleEntriesFix2 As Button
+    Friend WithEvents MultipleEntriesFix1 As Button
+    Friend WithEvents Label20 As Label
+    Friend WithEvents QuickFixes As TabPage
+    Friend WithEvents ResetCatroot2Folder As Button
+    Friend WithEvents ResetGroupPolicy As Button
+    Friend WithEvents Button51 As Button
+    Friend WithEvents Button54 As Button
+    Friend WithEvents Button55 As Button
+    Friend WithEvents ResetNotepad As Button
+    Friend WithEvents Button50 As Button
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Button56 As Button
+    Friend WithEvents Button57 As Button
+    Friend WithEvents Button58 As Button
+    Friend WithEvents Button59 As Button
+    Friend WithEvents Button60 As Button
+    Friend WithEvents ResetDataUsage As Button
+    Friend WithEvents Button61 As Button
+    Friend WithEvents ResetWMIRepository As Button
+
+End Class
