@@ -61,7 +61,7 @@ Public Class EvaluationKind
             ' is fetched.
             Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM " & w32)
             For Each obj As ManagementObject In searcher.Get()
-                GraphicsCardName = obj.GetPropertyValue(data).ToString()
+                GraphicsCardName = Convert.ToString(obj.GetPropertyValue(data))
                 ' Stops at the first instance with a non-empty value, so with several adapters
                 ' only the first one listed is reported; empty values keep the loop going.
                 If Not String.IsNullOrEmpty(GraphicsCardName) Then Exit For

@@ -1,0 +1,3 @@
+Public Class Scan
+    Inherits Form
+End Class
