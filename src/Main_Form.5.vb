@@ -468,7 +468,7 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub Button62_Click(sender As Object, e As EventArgs)
+    Private Sub Button62_Click(sender As Object, e As EventArgs) Handles Button62.Click
         Process.Start("https://www.pchelpguides.example/rebuild-font-cache-in-windows")
 
     End Sub
@@ -485,99 +485,99 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub ResetRBQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetRBQF_Click(sender As Object, e As EventArgs) Handles ResetRBQF.Click
         ' PerformClick forwards to the main button's handler, so the fix logic lives in one place
         ' and this button always does the same as the main one.
         ResetRecycleBin.PerformClick()
 
     End Sub
 
-    Private Sub Button63_Click(sender As Object, e As EventArgs)
+    Private Sub Button63_Click(sender As Object, e As EventArgs) Handles Button63.Click
         Process.Start("https://www.pchelpguides.example/recycle-bin-is-corrupted-windows")
 
     End Sub
 
-    Private Sub ResetWinsockQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetWinsockQF_Click(sender As Object, e As EventArgs) Handles ResetWinsockQF.Click
         winsock.PerformClick()
 
     End Sub
 
-    Private Sub Button67_Click(sender As Object, e As EventArgs)
+    Private Sub Button67_Click(sender As Object, e As EventArgs) Handles Button67.Click
         Process.Start("https://www.pchelpguides.example/reset-winsock-in-windows-10")
 
     End Sub
 
-    Private Sub ResetStoreCache_Click(sender As Object, e As EventArgs)
+    Private Sub ResetStoreCache_Click(sender As Object, e As EventArgs) Handles ResetStoreCache.Click
         ClearStoreCache.PerformClick()
 
     End Sub
 
-    Private Sub Button65_Click(sender As Object, e As EventArgs)
+    Private Sub Button65_Click(sender As Object, e As EventArgs) Handles Button65.Click
         Process.Start("https://www.pchelpguides.example/reset-windows-store-apps-windows-10")
 
     End Sub
 
-    Private Sub ResetDNSQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetDNSQF_Click(sender As Object, e As EventArgs) Handles ResetDNSQF.Click
         FixDNSResolverCache.PerformClick()
 
     End Sub
 
-    Private Sub ResetTCPQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetTCPQF_Click(sender As Object, e As EventArgs) Handles ResetTCPQF.Click
         ResetInternetProtocol.PerformClick()
 
     End Sub
 
-    Private Sub Button71_Click(sender As Object, e As EventArgs)
+    Private Sub Button71_Click(sender As Object, e As EventArgs) Handles Button71.Click
         Process.Start("https://www.pchelpguides.example/flush-windows-dns-cache")
 
     End Sub
 
-    Private Sub Button69_Click(sender As Object, e As EventArgs)
+    Private Sub Button69_Click(sender As Object, e As EventArgs) Handles Button69.Click
         Process.Start("https://www.pchelpguides.example/reset-tcp-ip-internet-protocol")
 
     End Sub
 
-    Private Sub ResetDefenderQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetDefenderQF_Click(sender As Object, e As EventArgs) Handles ResetDefenderQF.Click
         RepairWindowsDefender.PerformClick()
 
     End Sub
 
-    Private Sub Button74_Click(sender As Object, e As EventArgs)
+    Private Sub Button74_Click(sender As Object, e As EventArgs) Handles Button74.Click
         Button24.PerformClick()
 
     End Sub
 
-    Private Sub ResetFirewallQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetFirewallQF_Click(sender As Object, e As EventArgs) Handles ResetFirewallQF.Click
         ResetWindowsFirewall.PerformClick()
 
     End Sub
 
-    Private Sub Button72_Click(sender As Object, e As EventArgs)
+    Private Sub Button72_Click(sender As Object, e As EventArgs) Handles Button72.Click
         Process.Start("https://www.pchelpguides.example/reset-windows-firewall-settings")
 
     End Sub
 
-    Private Sub ResetSettingsQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetSettingsQF_Click(sender As Object, e As EventArgs) Handles ResetSettingsQF.Click
         ResetPCSettings.PerformClick()
 
     End Sub
 
-    Private Sub Button68_Click(sender As Object, e As EventArgs)
+    Private Sub Button68_Click(sender As Object, e As EventArgs) Handles Button68.Click
         Button44.PerformClick()
 
     End Sub
 
-    Private Sub ResetWinUpdateQF_Click(sender As Object, e As EventArgs)
+    Private Sub ResetWinUpdateQF_Click(sender As Object, e As EventArgs) Handles ResetWinUpdateQF.Click
         ClearWindowsUpdateHistory.PerformClick()
 
     End Sub
 
-    Private Sub Button64_Click(sender As Object, e As EventArgs)
+    Private Sub Button64_Click(sender As Object, e As EventArgs) Handles Button64.Click
         Button18.PerformClick()
 
     End Sub
 
-    Private Sub WindowsSandboxFailedToStart_Click(sender As Object, e As EventArgs)
+    Private Sub WindowsSandboxFailedToStart_Click(sender As Object, e As EventArgs) Handles WindowsSandboxFailedToStart.Click
 
         ' Only a Yes answer runs DISM. With /k the console stays open after DISM ends, and because
         ' this call waits, the form is blocked until the user closes that window.
@@ -589,12 +589,12 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub Button66_Click(sender As Object, e As EventArgs)
+    Private Sub Button66_Click(sender As Object, e As EventArgs) Handles Button66.Click
         Process.Start("https://www.pchelpguides.example/windows-sandbox-error-0x8007005")
 
     End Sub
 
-    Private Sub WindowsUpdateSpecialError_Click(sender As Object, e As EventArgs)
+    Private Sub WindowsUpdateSpecialError_Click(sender As Object, e As EventArgs) Handles WindowsUpdateSpecialError.Click
 
         ' CreateSubKey opens or creates the key, so a missing UX key is not an error. Writing
         ' under HKLM needs administrator rights.
@@ -610,40 +610,40 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub Button70_Click(sender As Object, e As EventArgs)
+    Private Sub Button70_Click(sender As Object, e As EventArgs) Handles Button70.Click
         Description.Show()
         Description.DescriptionText.Text = "这是最常见的 Windows 更新错误 0x80070057 之一。"
         Description.CauseText.Text = "1. 将注册表值""IsConvergedUpdateStackEnabled""设置为 0：" + space + "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WindowsUpdate\UX" + space + "2. 将注册表值""UxOption""设置为 0：" + space + "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\WindowsUpdate\UX\Settings" + space + "3. 将""%SystemRoot%\SoftwareDistribution""重命名为""SoftwareDistribution.bck"""
 
     End Sub
 
-    Private Sub TelnetIsNotRecognised_Click(sender As Object, e As EventArgs)
+    Private Sub TelnetIsNotRecognised_Click(sender As Object, e As EventArgs) Handles TelnetIsNotRecognised.Click
 
         Shell("cmd.exe /k DISM /online /enable-feature /featurename:TelnetClient", AppWinStyle.NormalFocus)
 
     End Sub
 
-    Private Sub Button73_Click(sender As Object, e As EventArgs)
+    Private Sub Button73_Click(sender As Object, e As EventArgs) Handles Button73.Click
         Description.Show()
         Description.DescriptionText.Text = "Telnet（电传打字机网络的缩写）是一种用于互联网或 LAN 通信的协议。 它主要用于轻松控制其他计算机。"
         Description.CauseText.Text = "从 Windows 功能选项启用 Telnet 客户端，相当于运行 CMD 命令：" + space + "dism /online /Enable-Feature /FeatureName:TelnetClient"
 
     End Sub
 
-    Private Sub WslRegisterDistributionFailed_Click(sender As Object, e As EventArgs)
+    Private Sub WslRegisterDistributionFailed_Click(sender As Object, e As EventArgs) Handles WslRegisterDistributionFailed.Click
 
         Shell("cmd.exe /k DISM /online /enable-feature /featurename:Microsoft-Windows-Subsystem-Linux", AppWinStyle.NormalFocus)
 
     End Sub
 
-    Private Sub Button75_Click(sender As Object, e As EventArgs)
+    Private Sub Button75_Click(sender As Object, e As EventArgs) Handles Button75.Click
         Description.Show()
         Description.DescriptionText.Text = "对于开发人员来说，WSL 或 Windows Subsystem for Linux for Windows 11 是一个出色的工具。 但有时在命令行启动时，它会抛出错误代码 0x8007019e 或 0x8000000d。"
         Description.CauseText.Text = "从 Windows 功能选项启用 Windows 子系统 Linux，相当于运行 CMD 命令：" + space + "dism /online /Enable-Feature /FeatureName:Microsoft-Windows-Subsystem-Linux"
 
     End Sub
 
-    Private Sub ResetSoftwareDistribution_Click(sender As Object, e As EventArgs)
+    Private Sub ResetSoftwareDistribution_Click(sender As Object, e As EventArgs) Handles ResetSoftwareDistribution.Click
 
 
         Shell("net stop wuauserv", AppWinStyle.MinimizedFocus)
@@ -655,12 +655,12 @@ Partial Public Class Main_Form
         Balloon()
     End Sub
 
-    Private Sub Button76_Click(sender As Object, e As EventArgs)
+    Private Sub Button76_Click(sender As Object, e As EventArgs) Handles Button76.Click
         Process.Start("https://www.pchelpguides.example/software-distribution-folder-in-windows")
 
     End Sub
 
-    Private Sub RecycleBinIsGreyedOut_Click(sender As Object, e As EventArgs)
+    Private Sub RecycleBinIsGreyedOut_Click(sender As Object, e As EventArgs) Handles RecycleBinIsGreyedOut.Click
         ' OpenSubKey returns Nothing when the NonEnum key is missing, and this handler has no
         ' error trap, so the call throws in that case.
         My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\NonEnum", True).SetValue("{645FF040-5081-101B-9F08-00AA002F954E}", 0)
@@ -670,7 +670,7 @@ Partial Public Class Main_Form
 
     End Sub
 
-    Private Sub Button77_Click(sender As Object, e As EventArgs)
+    Private Sub Button77_Click(sender As Object, e As EventArgs) Handles Button77.Click
         Description.Show()
         Description.DescriptionText.Text = "如果 Windows 11 中""桌面图标设置""窗口中的""回收站""选项呈灰色，您可以使用此选项来解决该问题。 它将帮助您恢复桌面图标设置面板中的回收站选项，以便您可以在桌面上显示或隐藏回收站。"
         Description.CauseText.Text = "1. 导航至：""HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\NonEnum""" + Environment.NewLine + Environment.NewLine + "2. 将值 {645FF040-5081-101B-9F08-00AA002F954E} 设置为 0"

@@ -6,7 +6,7 @@ Partial Public Class Main_Form
     Inherits System.Windows.Forms.Form
 
     'Showing Battery Time Remaining --------------------------------------------------
-    Private Sub BatteryRemainingTime_Click(sender As Object, e As EventArgs)
+    Private Sub BatteryRemainingTime_Click(sender As Object, e As EventArgs) Handles BatteryRemainingTime.Click
         ' Writing under HKLM needs the process to run elevated. CreateSubKey opens Power if it
         ' exists and creates it otherwise.
         Dim energykey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True).CreateSubKey("Power")
@@ -18,7 +18,7 @@ Partial Public Class Main_Form
         Balloon()
     End Sub
 
-    Private Sub Button78_Click(sender As Object, e As EventArgs)
+    Private Sub Button78_Click(sender As Object, e As EventArgs) Handles Button78.Click
         Description.Show()
         Description.DescriptionText.Text = "如果您使用的是 Windows 11 笔记本电脑，并且想知道通过备用电池可以继续使用计算机多长时间，在必须充电之前，您可以使用 FixWin 并使 Windows 10 显示剩余电池时间"
         ' This text repeats the three values written in BatteryRemainingTime_Click, so change both
@@ -27,7 +27,7 @@ Partial Public Class Main_Form
     End Sub
 
     'Thumbnail not loading or working -----------------------------------------------
-    Private Sub Button80_Click(sender As Object, e As EventArgs)
+    Private Sub Button80_Click(sender As Object, e As EventArgs) Handles Button80.Click
         Description.Show()
         Description.DescriptionText.Text = "有时，由于加载大量图像和随机问题，缩略图缓存会损坏。 这可能会导致缩略图加载不当或根本无法加载"
         ' /A with no attribute letter also matches hidden and system files, /F removes read-only
@@ -36,12 +36,12 @@ Partial Public Class Main_Form
                                      "DEL /F /S /Q /A %LocalAppData%\Microsoft\Windows\Explorer\thumbcache_*.db"
     End Sub
 
-    Private Sub ResetThumbnailCache_Click(sender As Object, e As EventArgs)
+    Private Sub ResetThumbnailCache_Click(sender As Object, e As EventArgs) Handles ResetThumbnailCache.Click
         fileHandler.WriteToFileRunAndDelete(batchFileProvider.GetThumbnailClearFile())
     End Sub
 
     '----------------------------------BEGINING DLL: Re-register all DLL Files ------------------------------
-    Private Sub Button81_Click(sender As Object, e As EventArgs)
+    Private Sub Button81_Click(sender As Object, e As EventArgs) Handles Button81.Click
         Description.Show()
         Description.DescriptionText.Text = "如果某些程序出现 DLL 文件损坏等错误并且无法打开应用程序，重新注册系统 DLL 文件会有所帮助。"
         ' %%f is the batch-file form of a loop variable; typed directly at a prompt it takes a
@@ -50,17 +50,17 @@ Partial Public Class Main_Form
                                      "for %%f in (*.dll) do regsvr32 /s %%f"
     End Sub
 
-    Private Sub ReRegisterAllDLLFiles_Click(sender As Object, e As EventArgs)
+    Private Sub ReRegisterAllDLLFiles_Click(sender As Object, e As EventArgs) Handles ReRegisterAllDLLFiles.Click
         fileHandler.WriteToFileRunAndDelete(batchFileProvider.GetResetDllFile())
     End Sub
 
 
     '-------------------------------Rebuild tokens.dat-------------------------------
-    Private Sub IssuesWithWindowsActivation_Click(sender As Object, e As EventArgs)
+    Private Sub IssuesWithWindowsActivation_Click(sender As Object, e As EventArgs) Handles IssuesWithWindowsActivation.Click
         fileHandler.WriteToFileRunAndDelete(batchFileProvider.GetRebuildTokensFile())
     End Sub
 
-    Private Sub Button82_Click(sender As Object, e As EventArgs)
+    Private Sub Button82_Click(sender As Object, e As EventArgs) Handles Button82.Click
         Description.Show()
         Description.DescriptionText.Text = "有时，Tokens.dat 文件可能会损坏，从而导致 Windows 激活可能无法成功进行。"
         ' /rilc makes slmgr reinstall the license files from the system folders.
