@@ -61,7 +61,7 @@ Partial Public Class Main_Form
         ' Stops the WMI and Security Center services, deletes the WMI repository folder, then
         ' starts the services again in the reverse of the order they were stopped. If this
         ' sequence is changed, keep the start order mirroring the stop order.
-        Shell("Rd /s /q ""%windir%\System32\wbem\Repository""", AppWinStyle.Hide)
+        Shell("cmd.exe /c Rd /s /q ""%windir%\System32\wbem\Repository""", AppWinStyle.Hide)
         Shell("net start wscsvc", AppWinStyle.Hide)
         Shell("net start winmgmt", AppWinStyle.Hide)
         Balloon()
