@@ -153,7 +153,7 @@ Partial Public Class Main_Form
         CheckForUpdates()
     End Sub
 
-    Public Sub SELREFEN_Logo_Click_1(sender As Object, e As EventArgs)
+    Public Sub SELREFEN_Logo_Click_1(sender As Object, e As EventArgs) Handles SELREFEN_Logo.Click
         Process.Start("Http://www.mivaren.com")
     End Sub
 
