@@ -1,6 +1,6 @@
 Imports System.Windows.Forms.VisualStyles
 
-Namespace ButtonExtended
+Namespace Global.ButtonExtended
     ''' <summary>
     ''' A button drawn as a command link: its Text on the first line and the
     ''' SupplementalExplaination as a smaller note beneath it.
@@ -23,8 +23,6 @@ Namespace ButtonExtended
                 Invalidate()
             End Set
         End Property
-
-        Public Property image As Image
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             ButtonRenderer.DrawButton(e.Graphics, ClientRectangle, If(Enabled, PushButtonState.Normal, PushButtonState.Disabled))
