@@ -486,9 +486,10 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetRBQF_Click(sender As Object, e As EventArgs) Handles ResetRBQF.Click
-        ' PerformClick forwards to the main button's handler, so the fix logic lives in one place
-        ' and this button always does the same as the main one.
-        ResetRecycleBin.PerformClick()
+        ' Calling the main button's handler keeps the fix logic in one place, so this button always
+        ' does the same as the main one. PerformClick would do nothing while the main button's
+        ' page is not shown.
+        ResetRecycleBin_Click(sender, e)
 
     End Sub
 
@@ -498,7 +499,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetWinsockQF_Click(sender As Object, e As EventArgs) Handles ResetWinsockQF.Click
-        winsock.PerformClick()
+        winsock_Click(sender, e)
 
     End Sub
 
@@ -508,7 +509,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetStoreCache_Click(sender As Object, e As EventArgs) Handles ResetStoreCache.Click
-        ClearStoreCache.PerformClick()
+        ClearStoreCache_Click(sender, e)
 
     End Sub
 
@@ -518,12 +519,12 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetDNSQF_Click(sender As Object, e As EventArgs) Handles ResetDNSQF.Click
-        FixDNSResolverCache.PerformClick()
+        FixDNSResolverCache_Click(sender, e)
 
     End Sub
 
     Private Sub ResetTCPQF_Click(sender As Object, e As EventArgs) Handles ResetTCPQF.Click
-        ResetInternetProtocol.PerformClick()
+        ResetInternetProtocol_Click(sender, e)
 
     End Sub
 
@@ -538,17 +539,17 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetDefenderQF_Click(sender As Object, e As EventArgs) Handles ResetDefenderQF.Click
-        RepairWindowsDefender.PerformClick()
+        RepairWindowsDefender_Click(sender, e)
 
     End Sub
 
     Private Sub Button74_Click(sender As Object, e As EventArgs) Handles Button74.Click
-        Button24.PerformClick()
+        Button24_Click(sender, e)
 
     End Sub
 
     Private Sub ResetFirewallQF_Click(sender As Object, e As EventArgs) Handles ResetFirewallQF.Click
-        ResetWindowsFirewall.PerformClick()
+        ResetWindowsFirewall_Click(sender, e)
 
     End Sub
 
@@ -558,22 +559,22 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetSettingsQF_Click(sender As Object, e As EventArgs) Handles ResetSettingsQF.Click
-        ResetPCSettings.PerformClick()
+        ResetPCSettings_Click(sender, e)
 
     End Sub
 
     Private Sub Button68_Click(sender As Object, e As EventArgs) Handles Button68.Click
-        Button44.PerformClick()
+        Button44_Click(sender, e)
 
     End Sub
 
     Private Sub ResetWinUpdateQF_Click(sender As Object, e As EventArgs) Handles ResetWinUpdateQF.Click
-        ClearWindowsUpdateHistory.PerformClick()
+        ClearWindowsUpdateHistory_Click(sender, e)
 
     End Sub
 
     Private Sub Button64_Click(sender As Object, e As EventArgs) Handles Button64.Click
-        Button18.PerformClick()
+        Button18_Click(sender, e)
 
     End Sub
 
