@@ -15,7 +15,7 @@ Public Class SupportedScreenSizes
             searcher.Scope = New ManagementScope(New ManagementPath("\\" & computerName & "\root\cimv2:" & [class]))
             Return (From vidSetting In searcher.Get().Cast(Of ManagementBaseObject)()
                     Order By vidSetting("HorizontalResolution"), vidSetting("VerticalResolution"), vidSetting("NumberOfColors")
-                    Select vidSetting("HorizontalResolution") & " x " & vidSetting("VerticalResolution")).Distinct().ToArray()
+                    Select $"{vidSetting("HorizontalResolution")} x {vidSetting("VerticalResolution")}").Distinct().ToArray()
         End Using
     End Function
 End Class
