@@ -1,0 +1,60 @@
+Public Class CommandFixTests
+    <Fact>
+    Public Sub ResetInternetProtocolRunsNetshThenShowsSuccess()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.ResetInternetProtocol))
+                         Assert.Equal({"netsh int ip reset"}, StandInLines())
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FixDNSResolverCacheRunsItsCommandsInOrder()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.FixDNSResolverCache))
+                         Assert.Equal({"ipconfig /flushdns", "net stop dnscache", "net start dnscache"}, StandInLines())
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickFixForwardsToTheMainFix()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.ResetDNSQF))
+                         Assert.Equal({"ipconfig /flushdns", "net stop dnscache", "net start dnscache"}, StandInLines())
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TroubleshooterStartsItsMsdtDiagnostic()
+        WithMainForm(Sub(form)
+                         Assert.Empty(Click(form, form.PlayingAudio))
+                         Assert.Equal({"cmd.exe /c %systemroot%\system32\msdt.exe -id AudioPlaybackDiagnostic"}, StandInLines())
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetRecycleBinEmptiesEveryDriveOnlyWhenTheAnswerIsYes()
+        WithMainForm(Sub(form)
+                         Assert.Single(Click(form, form.ResetRecycleBin, DialogResult.No))
+                         Assert.Empty(StandInLines(0))
+                         Assert.Equal(2, Click(form, form.ResetRecycleBin, DialogResult.Yes).Count)
+                         Dim expected = My.Computer.FileSystem.Drives.Select(Function(drive) "cmd.exe /c rd /s /q " & drive.Name & "$RECYCLE.BIN")
+                         Assert.Equal(expected.OrderBy(Function(line) line), StandInLines(expected.Count).OrderBy(Function(line) line))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ActionCenterAndRunsItsFiveCommands()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.ActionCenterAnd))
+                         Dim expected = {"net stop winmgmt", "net stop wscsvc", "cmd.exe /c Rd /s /q %windir%\System32\wbem\Repository", "net start wscsvc", "net start winmgmt"}
+                         Assert.Equal(expected.OrderBy(Function(line) line), StandInLines(5).OrderBy(Function(line) line))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SomethingHappenedWritesTheReRegisterScripts()
+        WithMainForm(Sub(form) Click(form, form.SomethingHappened))
+        Assert.Contains("-File """"C:\UWT\Script1.ps1""""' -Verb RunAs", File.ReadAllText(Path.Combine("C:", "UWT", "script.bat")))
+        Assert.StartsWith("Get-AppXPackage | Foreach {Add-AppxPackage", File.ReadAllText(Path.Combine("C:", "UWT", "script1.ps1")))
+    End Sub
+End Class
