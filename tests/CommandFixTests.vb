@@ -8,6 +8,17 @@ Public Class CommandFixTests
     End Sub
 
     <Fact>
+    Public Sub WelcomePageCommandLinksRunTheirPrograms()
+        WithMainForm(Sub(form)
+                         Assert.Single(Click(form, form.SystemFileChecker))
+                         Click(form, form.CreateRestorePoint)
+                         Click(form, form.CommandLink1)
+                         Dim expected = {"sfc /scannow", "SystemPropertiesProtection", "cmd.exe /k Dism /Online /Cleanup-Image /RestoreHealth"}
+                         Assert.Equal(expected.OrderBy(Function(line) line), StandInLines(3).Select(Function(line) line.Trim()).OrderBy(Function(line) line))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FixDNSResolverCacheRunsItsCommandsInOrder()
         WithMainForm(Sub(form)
                          Assert.Equal({Success}, Click(form, form.FixDNSResolverCache))
