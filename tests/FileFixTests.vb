@@ -31,13 +31,15 @@ Public Class FileFixTests
 
     <Fact>
     Public Sub TaskbarJumplistDeletesBothDestinationFolders()
-        Dim recent As String = Path.Combine("C:", "Users", Environment.UserName, "AppData", "Roaming", "Microsoft", "Windows", "Recent")
-        Dim folders = {Path.Combine(recent, "AutomaticDestinations"), Path.Combine(recent, "CustomDestinations")}
-        For Each folder As String In folders
-            File.WriteAllText(Path.Combine(Directory.CreateDirectory(folder).FullName, "list"), "")
-        Next
-        WithMainForm(Sub(form) Assert.Equal({Success}, Click(form, form.TaskbarJumplist)))
-        Assert.DoesNotContain(folders, AddressOf Directory.Exists)
+        WithMainForm(Sub(form)
+                         Dim recent As String = Path.Combine("C:", "Users", Environment.UserName, "AppData", "Roaming", "Microsoft", "Windows", "Recent")
+                         Dim folders = {Path.Combine(recent, "AutomaticDestinations"), Path.Combine(recent, "CustomDestinations")}
+                         For Each folder As String In folders
+                             File.WriteAllText(Path.Combine(Directory.CreateDirectory(folder).FullName, "list"), "")
+                         Next
+                         Assert.Equal({Success}, Click(form, form.TaskbarJumplist))
+                         Assert.DoesNotContain(folders, AddressOf Directory.Exists)
+                     End Sub)
     End Sub
 
     <Fact>
