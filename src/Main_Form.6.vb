@@ -75,6 +75,7 @@ Partial Public Class Main_Form
     End Sub
     Private Sub WindowsSavingJPGsDownloadedAsJFIFs_Click(sender As Object, e As EventArgs) Handles WindowsSavingJPGsDownloadedAsJFIFs.Click
         My.Computer.Registry.ClassesRoot.OpenSubKey("MIME\Database\Content Type\image/jpeg", True).SetValue("Extension", ".jpg")
+        Balloon()
     End Sub
 
     Private Sub Button83_Click(sender As Object, e As EventArgs) Handles Button83.Click
@@ -83,7 +84,6 @@ Partial Public Class Main_Form
         Description.CauseText.Text = "在以下注册表位置：" + Environment.NewLine + Environment.NewLine +
                                      "HKEY_CLASSES_ROOT\MIME\Database\Content Type\image/jpeg" + Environment.NewLine + Environment.NewLine +
                                      "将““Extension””键值设置为““.jpg””。"
-        Balloon()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

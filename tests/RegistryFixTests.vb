@@ -49,4 +49,15 @@ Public Class RegistryFixTests
         WithMainForm(Sub(form) Assert.Equal({Success}, Click(form, form.MultipleEntriesFix2)))
         Assert.Equal(0, Registry.ClassesRoot.OpenSubKey("CLSID\{018D5C66-4533-4307-9B53-224DE2ED1FE6}").GetValue("System.IsPinnedToNameSpaceTree"))
     End Sub
+
+    <Fact>
+    Public Sub JfifFixSetsJpgAndOnlyTheFixShowsSuccess()
+        Const jpeg As String = "MIME\Database\Content Type\image/jpeg"
+        Registry.ClassesRoot.CreateSubKey(jpeg).SetValue("Extension", ".jfif")
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.WindowsSavingJPGsDownloadedAsJFIFs))
+                         Assert.Empty(Click(form, form.Button83))
+                     End Sub)
+        Assert.Equal(".jpg", Registry.ClassesRoot.OpenSubKey(jpeg).GetValue("Extension"))
+    End Sub
 End Class
