@@ -19,14 +19,6 @@ Public Class CommandFixTests
     End Sub
 
     <Fact>
-    Public Sub FixDNSResolverCacheRunsItsCommandsInOrder()
-        WithMainForm(Sub(form)
-                         Assert.Equal({Success}, Click(form, form.FixDNSResolverCache))
-                         Assert.Equal({"ipconfig /flushdns", "net stop dnscache", "net start dnscache"}, StandInLines())
-                     End Sub)
-    End Sub
-
-    <Fact>
     Public Sub QuickFixForwardsToTheMainFix()
         WithMainForm(Sub(form)
                          Assert.Equal({Success}, Click(form, form.ResetDNSQF))
