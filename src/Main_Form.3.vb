@@ -6,10 +6,11 @@ Partial Public Class Main_Form
 #Region " Operating System "
     Public Sub ClearWindowsUpdateHistory_Click(sender As Object, e As EventArgs) Handles ClearWindowsUpdateHistory.Click
         On Error Resume Next
-        ' Shell without Wait returns right away. Under On Error Resume Next, every step runs even
-        ' if an earlier one fails, and Balloon is always shown.
-        Shell("net stop wuauserv", vbHide)
-        Shell("net stop AeLookupSvc", vbHide)
+        ' Both stops are waited on, so the log is deleted only once the services have let it go.
+        ' Under On Error Resume Next, every step runs even if an earlier one fails, and Balloon is
+        ' always shown.
+        Shell("net stop wuauserv", vbHide, True)
+        Shell("net stop AeLookupSvc", vbHide, True)
         My.Computer.FileSystem.DeleteFile("C:\Windows\SoftwareDistribution\DataStore\Logs\edb.log", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Shell("net start wuauserv", vbHide)
         Shell("net start AeLookupSvc", vbHide)
@@ -31,7 +32,7 @@ Partial Public Class Main_Form
         Balloon()
     End Sub
     Public Sub TheApplicationsWasNotInstalled_Click(sender As Object, e As EventArgs) Handles TheApplicationsWasNotInstalled.Click
-        Shell("net stop wuauserv", vbMinimizedFocus)
+        Shell("net stop wuauserv", vbMinimizedFocus, True)
         ' The folder is renamed rather than deleted, so the old contents stay in
         ' SoftwareDistribution.bck. If a folder with that name already exists, ren fails and
         ' SoftwareDistribution stays where it is.
@@ -294,7 +295,7 @@ Partial Public Class Main_Form
     Public Sub DisableOnedrive_Click(sender As Object, e As EventArgs) Handles DisableOnedrive.Click
         On Error Resume Next
         ' Disable
-        ' HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\OneDrive
+        ' HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\SkyDrive
         ' Value DisableFileSync - Enabled = 1, Disable = 0
         My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", True).CreateSubKey("OneDrive").SetValue("DisableFileSync", &H1, RegistryValueKind.DWord)
         Balloon()

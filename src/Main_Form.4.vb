@@ -56,14 +56,14 @@ Partial Public Class Main_Form
         ' With On Error Resume Next, any step that throws is skipped and the next one still runs.
         ' Balloon is shown whether or not the earlier steps worked.
         On Error Resume Next
-        Shell("net stop winmgmt", AppWinStyle.Hide)
-        Shell("net stop wscsvc", AppWinStyle.Hide)
+        Shell("net stop winmgmt", AppWinStyle.Hide, True)
+        Shell("net stop wscsvc", AppWinStyle.Hide, True)
         ' Stops the WMI and Security Center services, deletes the WMI repository folder, then
         ' starts the services again in the reverse of the order they were stopped. If this
         ' sequence is changed, keep the start order mirroring the stop order.
-        Shell("cmd.exe /c Rd /s /q ""%windir%\System32\wbem\Repository""", AppWinStyle.Hide)
-        Shell("net start wscsvc", AppWinStyle.Hide)
-        Shell("net start winmgmt", AppWinStyle.Hide)
+        Shell("cmd.exe /c Rd /s /q ""%windir%\System32\wbem\Repository""", AppWinStyle.Hide, True)
+        Shell("net start wscsvc", AppWinStyle.Hide, True)
+        Shell("net start winmgmt", AppWinStyle.Hide, True)
         Balloon()
     End Sub
 

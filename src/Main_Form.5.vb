@@ -647,7 +647,7 @@ Partial Public Class Main_Form
     Private Sub ResetSoftwareDistribution_Click(sender As Object, e As EventArgs) Handles ResetSoftwareDistribution.Click
 
 
-        Shell("net stop wuauserv", AppWinStyle.MinimizedFocus)
+        Shell("net stop wuauserv", AppWinStyle.MinimizedFocus, True)
 
         RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", 0, True)
         Shell("net start wuauserv", AppWinStyle.MinimizedFocus)

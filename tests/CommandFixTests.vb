@@ -49,8 +49,23 @@ Public Class CommandFixTests
     Public Sub ActionCenterAndRunsItsFiveCommands()
         WithMainForm(Sub(form)
                          Assert.Equal({Success}, Click(form, form.ActionCenterAnd))
-                         Dim expected = {"net stop winmgmt", "net stop wscsvc", "cmd.exe /c Rd /s /q %windir%\System32\wbem\Repository", "net start wscsvc", "net start winmgmt"}
-                         Assert.Equal(expected.OrderBy(Function(line) line), StandInLines(5).OrderBy(Function(line) line))
+                         Assert.Equal({"net stop winmgmt", "net stop wscsvc", "cmd.exe /c Rd /s /q %windir%\System32\wbem\Repository", "net start wscsvc", "net start winmgmt"}, StandInLines(5))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetSoftwareDistributionRenamesTheFolderOnlyOnceTheServiceHasStopped()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.ResetSoftwareDistribution))
+                         Assert.Equal({"net stop wuauserv", "cmd.exe /c cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", "net start wuauserv"}, StandInLines(3))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClearWindowsUpdateHistoryStopsBothServicesBeforeItGoesOn()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.ClearWindowsUpdateHistory))
+                         Assert.Equal({"net stop wuauserv", "net stop AeLookupSvc"}, StandInLines(4).Take(2))
                      End Sub)
     End Sub
 

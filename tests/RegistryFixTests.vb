@@ -37,7 +37,7 @@ Public Class RegistryFixTests
     Public Sub WindowsUpdateSpecialErrorWritesUxValuesThenRenamesSoftwareDistribution()
         WithMainForm(Sub(form)
                          Assert.Equal({Success}, Click(form, form.WindowsUpdateSpecialError))
-                         Assert.Contains("cmd.exe /c cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", StandInLines())
+                         Assert.Equal({"net stop wuauserv", "cmd.exe /c cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", "net start wuauserv"}, StandInLines(3))
                      End Sub)
         Dim ux As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\WindowsUpdate\UX")
         Assert.Equal(0, ux.GetValue("IsConvergedUpdateStackEnabled"))
