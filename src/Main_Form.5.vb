@@ -447,11 +447,14 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetDataUsage_Click(sender As Object, e As EventArgs) Handles ResetDataUsage.Click
+        ' The Diagnostic Policy Service keeps the database in sru open, so it stops meanwhile.
         ' Ownership is taken first so the rename is allowed. A sru.old left from an earlier run
         ' makes the rename fail.
+        Shell("net stop DPS", AppWinStyle.Hide, True)
         RunInCMD("takeown /F C:\Windows\System32\sru", 0, True)
 
         RunInCMD("ren C:\Windows\System32\sru sru.old", 0, True)
+        Shell("net start DPS", AppWinStyle.Hide, True)
 
         Balloon()
 

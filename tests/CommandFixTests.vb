@@ -70,6 +70,14 @@ Public Class CommandFixTests
     End Sub
 
     <Fact>
+    Public Sub ResetDataUsageStopsTheDiagnosticPolicyServiceAroundTheRename()
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.ResetDataUsage))
+                         Assert.Equal({"net stop DPS", "cmd.exe /c takeown /F C:\Windows\System32\sru", "cmd.exe /c ren C:\Windows\System32\sru sru.old", "net start DPS"}, StandInLines(4))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SomethingHappenedWritesTheReRegisterScripts()
         WithMainForm(Sub(form) Click(form, form.SomethingHappened))
         Assert.Contains("-File """"C:\UWT\Script1.ps1""""' -Verb RunAs", File.ReadAllText(Path.Combine("C:", "UWT", "script.bat")))
