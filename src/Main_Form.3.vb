@@ -295,7 +295,7 @@ Partial Public Class Main_Form
     Public Sub DisableOnedrive_Click(sender As Object, e As EventArgs) Handles DisableOnedrive.Click
         On Error Resume Next
         ' Disable
-        ' HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\SkyDrive
+        ' HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\OneDrive
         ' Value DisableFileSync - Enabled = 1, Disable = 0
         My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", True).CreateSubKey("OneDrive").SetValue("DisableFileSync", &H1, RegistryValueKind.DWord)
         Balloon()
@@ -303,9 +303,9 @@ Partial Public Class Main_Form
     Public Sub Revert_Click(sender As Object, e As EventArgs) Handles Revert.Click
         On Error Resume Next
         ' Replace DisableFileSync
-        ' HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\SkyDrive
+        ' HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\OneDrive
         ' Value DisableFileSync - Enabled = 1, Disable = 0
-        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", True).CreateSubKey("SkyDrive").DeleteValue("DisableFileSync", False)
+        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", True).CreateSubKey("OneDrive").DeleteValue("DisableFileSync", False)
         Balloon()
     End Sub
 #End Region

@@ -45,6 +45,18 @@ Public Class RegistryFixTests
     End Sub
 
     <Fact>
+    Public Sub OneDriveRevertDeletesTheValueThatDisableWrote()
+        Const policy As String = "SOFTWARE\Policies\Microsoft\Windows\OneDrive"
+        Registry.LocalMachine.CreateSubKey(policy).DeleteValue("DisableFileSync", False)
+        WithMainForm(Sub(form)
+                         Assert.Equal({Success}, Click(form, form.DisableOnedrive))
+                         Assert.Equal(1, Registry.LocalMachine.OpenSubKey(policy).GetValue("DisableFileSync"))
+                         Assert.Equal({Success}, Click(form, form.Revert))
+                     End Sub)
+        Assert.Null(Registry.LocalMachine.OpenSubKey(policy).GetValue("DisableFileSync"))
+    End Sub
+
+    <Fact>
     Public Sub MultipleEntriesFix2UnpinsTheCloudFolder()
         WithMainForm(Sub(form) Assert.Equal({Success}, Click(form, form.MultipleEntriesFix2)))
         Assert.Equal(0, Registry.ClassesRoot.OpenSubKey("CLSID\{018D5C66-4533-4307-9B53-224DE2ED1FE6}").GetValue("System.IsPinnedToNameSpaceTree"))
