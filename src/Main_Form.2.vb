@@ -100,13 +100,16 @@ Partial Public Class Main_Form
     End Sub
     Sub CheckForUpdates()
 
-        ' Any failing step below is skipped silently and the next one runs.
+        ' Any failing step below is skipped silently and the next one runs; only a failed download
+        ' is reported.
         On Error Resume Next
 
         If My.Computer.Network.IsAvailable Then
             MsgBox("在我们检查更新之前，您可以继续使用 FixWin。", MsgBoxStyle.Information)
             My.Computer.Network.DownloadFile("http://www.utilityhub.example/downloads/Fixwin.txt", "C:\fw.txt")
-            If My.Computer.FileSystem.ReadAllText("C:\fw.txt") = My.Application.Info.Version.ToString() Then
+            If Err.Number <> 0 Then
+                MsgBox(Err.Description, MsgBoxStyle.Critical)
+            ElseIf My.Computer.FileSystem.ReadAllText("C:\fw.txt") = My.Application.Info.Version.ToString() Then
                 MsgBox("您已经使用的是最新版本！", MsgBoxStyle.Information)
             Else
                 Select Case MsgBox("FixWin " & My.Computer.FileSystem.ReadAllText("C:\fw.txt") & " 可供下载！" & Environment.NewLine & Environment.NewLine & "你想更新吗？", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
@@ -171,7 +174,6 @@ Partial Public Class Main_Form
              Order By vidSetting("HorizontalResolution"),
                       vidSetting("VerticalResolution"),
                       vidSetting("NumberOfColors")).LastOrDefault()
-        MsgBox(maxResolution)
         Return maxResolution
 
     End Function

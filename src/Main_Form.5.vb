@@ -206,6 +206,8 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        ' An empty clock speed fails to convert; that label then keeps its text.
+        On Error Resume Next
 
         Dim Aj As New EvaluationKind
 
@@ -269,6 +271,13 @@ Partial Public Class Main_Form
     End Function
 
     Private Sub BackgroundWorker3_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker3.DoWork
+        ' The labels belong to the UI thread, so the work is handed to it.
+        If InvokeRequired Then
+            Invoke(New DoWorkEventHandler(AddressOf BackgroundWorker3_DoWork), sender, e)
+            Return
+        End If
+        ' As in CHI_OperationCompleted, a label whose value fails to convert keeps its text.
+        On Error Resume Next
 
         processor_name.Text = GetGraphicsCardName("Win32_Processor", "Name")
         processor_cores.Text = GetGraphicsCardName("Win32_Processor", "NumberOfCores")
@@ -278,9 +287,9 @@ Partial Public Class Main_Form
         processor_Maxclockspeed.Text = GetGraphicsCardName("Win32_Processor", "MaxClockSpeed") / 1000 & " GHz"
         processor_Thread.Text = GetGraphicsCardName("Win32_Processor", "ThreadCount")
         processor_LogicalProcessors.Text = GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors")
-        ' Capacity is in bytes, and dividing by 1048576 (1024 × 1024) gives MB. For example,
-        ' 8589934592 / 1048576 = 8192 MB. This value is not rounded.
-        memory_totalram.Text = GetGraphicsCardName("Win32_PhysicalMemory", "Capacity") / 1048576 & " MB"
+        ' The total of all modules, in bytes; dividing by 1048576 (1024 × 1024) gives MB. For
+        ' example, 8589934592 / 1048576 = 8192 MB.
+        memory_totalram.Text = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1048576, 0) & " MB"
         memory_Speed.Text = GetGraphicsCardName("Win32_PhysicalMemory", "Speed") & " MHz"
         ' Available memory is in bytes. Rounding to zero decimals keeps the label whole, so
         ' 4294967296 bytes shows as 4096 MB.
