@@ -175,9 +175,9 @@ Partial Public Class Main_Form
 
         ' Because of &&, icacls runs only when takeown succeeds. Waiting keeps the delete from
         ' starting before the permissions change.
-        Shell("cmd.exe /c takeown /f """ + FolderName + """ &&icacls """ + FolderName + """ /grant administrators :F", , True)
+        Shell("cmd.exe /c takeown /f """ + FolderName + """ &&icacls """ + FolderName + """ /grant administrators:F", , True)
 
-        My.Computer.FileSystem.DeleteDirectory("C:\Windows\SoftwareDistribution", FileIO.DeleteDirectoryOption.DeleteAllContents)
+        My.Computer.FileSystem.DeleteDirectory(FolderName, FileIO.DeleteDirectoryOption.DeleteAllContents)
 
         Shell("net start wuauserv",,true)
 
