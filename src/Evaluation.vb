@@ -59,13 +59,16 @@ Public Class EvaluationKind
         Try
             ' w32 is used as the WMI class name in the query, and every property of each instance
             ' is fetched.
-            Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM " & w32)
-            For Each obj As ManagementObject In searcher.Get()
-                GraphicsCardName = Convert.ToString(obj.GetPropertyValue(data))
-                ' Stops at the first instance with a non-empty value, so with several adapters
-                ' only the first one listed is reported; empty values keep the loop going.
-                If Not String.IsNullOrEmpty(GraphicsCardName) Then Exit For
-            Next
+            Using searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM " & w32), results As ManagementObjectCollection = searcher.Get()
+                For Each obj As ManagementObject In results
+                    Using obj
+                        GraphicsCardName = Convert.ToString(obj.GetPropertyValue(data))
+                        ' Stops at the first instance with a non-empty value, so with several adapters
+                        ' only the first one listed is reported; empty values keep the loop going.
+                        If Not String.IsNullOrEmpty(GraphicsCardName) Then Exit For
+                    End Using
+                Next
+            End Using
         Catch ex As ManagementException
             ' Only WMI errors are caught here; the message is shown and an empty string is
             ' returned.

@@ -243,19 +243,22 @@ Partial Public Class Main_Form
         Try
 
 
-            Dim OS As New ManagementObjectSearcher("SELECT * FROM " & w32)
+            Using OS As New ManagementObjectSearcher("SELECT * FROM " & w32), results As ManagementObjectCollection = OS.Get
 
-            For Each obj In OS.Get
+                For Each obj In results
+                    Using obj
 
-                Message = Convert.ToString(obj.GetPropertyValue(data))
+                        Message = Convert.ToString(obj.GetPropertyValue(data))
 
-                ' Stops at the first non-empty value, so only one instance is reported for classes
-                ' with several. With two memory modules, the capacity shown is that of the first
-                ' module found.
-                If (Not String.IsNullOrEmpty(Message)) Then
-                    Exit For
-                End If
-            Next
+                        ' Stops at the first non-empty value, so only one instance is reported for classes
+                        ' with several. With two memory modules, the capacity shown is that of the first
+                        ' module found.
+                        If (Not String.IsNullOrEmpty(Message)) Then
+                            Exit For
+                        End If
+                    End Using
+                Next
+            End Using
 
 
         Catch excpt As ManagementException
@@ -492,8 +495,9 @@ Partial Public Class Main_Form
         ' a visible gradient.
         Dim top As Color = ColorTranslator.FromHtml("#e8eff5")
         Dim bottom As Color = ColorTranslator.FromHtml("#e8eff5")
-        Dim brush As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, top, bottom, Drawing2D.LinearGradientMode.ForwardDiagonal)
-        e.Graphics.FillRectangle(brush, Me.ClientRectangle)
+        Using brush As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, top, bottom, Drawing2D.LinearGradientMode.ForwardDiagonal)
+            e.Graphics.FillRectangle(brush, Me.ClientRectangle)
+        End Using
 
     End Sub
 
@@ -611,12 +615,15 @@ Partial Public Class Main_Form
 
         ' CreateSubKey opens or creates the key, so a missing UX key is not an error. Writing
         ' under HKLM needs administrator rights.
-        Dim key As RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\WindowsUpdate\UX")
+        Using key As RegistryKey = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\WindowsUpdate\UX")
 
 
-        key.SetValue("IsConvergedUpdateStackEnabled", 0)
+            key.SetValue("IsConvergedUpdateStackEnabled", 0)
 
-        key.CreateSubKey("Settings").SetValue("UxOption", 0)
+            Using settings As RegistryKey = key.CreateSubKey("Settings")
+                settings.SetValue("UxOption", 0)
+            End Using
+        End Using
 
         TheApplicationsWasNotInstalled_Click(Nothing, Nothing)
 

@@ -9,12 +9,13 @@ Partial Public Class Main_Form
     Private Sub BatteryRemainingTime_Click(sender As Object, e As EventArgs) Handles BatteryRemainingTime.Click
         ' Writing under HKLM needs the process to run elevated. CreateSubKey opens Power if it
         ' exists and creates it otherwise.
-        Dim energykey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True).CreateSubKey("Power")
-        ' Enabled 1 and Disabled 0 together switch the estimate on; setting only one of them
-        ' leaves the pair in conflict.
-        energykey.SetValue("EnergyEstimationEnabled", &H1)
-        energykey.SetValue("EnergyEstimationDisabled", 0)
-        energykey.SetValue("UserBatteryDischargeEstimator", 0)
+        Using control As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True), energykey As RegistryKey = control.CreateSubKey("Power")
+            ' Enabled 1 and Disabled 0 together switch the estimate on; setting only one of them
+            ' leaves the pair in conflict.
+            energykey.SetValue("EnergyEstimationEnabled", &H1)
+            energykey.SetValue("EnergyEstimationDisabled", 0)
+            energykey.SetValue("UserBatteryDischargeEstimator", 0)
+        End Using
         Balloon()
     End Sub
 
@@ -74,7 +75,9 @@ Partial Public Class Main_Form
         eventHandler.FixWinClosing()
     End Sub
     Private Sub WindowsSavingJPGsDownloadedAsJFIFs_Click(sender As Object, e As EventArgs) Handles WindowsSavingJPGsDownloadedAsJFIFs.Click
-        My.Computer.Registry.ClassesRoot.OpenSubKey("MIME\Database\Content Type\image/jpeg", True).SetValue("Extension", ".jpg")
+        Using jpeg As RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("MIME\Database\Content Type\image/jpeg", True)
+            jpeg.SetValue("Extension", ".jpg")
+        End Using
         Balloon()
     End Sub
 

@@ -27,6 +27,8 @@ Namespace System.Management
     End Class
 
     Public Class ManagementBaseObject
+        Implements IDisposable
+
         Friend ReadOnly Properties As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
         Default Public ReadOnly Property Item(propertyName As String) As Object
@@ -40,6 +42,9 @@ Namespace System.Management
             Properties.TryGetValue(propertyName, value)
             Return value
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObject
@@ -47,7 +52,7 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
 
         Private ReadOnly objects As List(Of ManagementObject)
 
@@ -62,6 +67,9 @@ Namespace System.Management
         Private Function GetObjectEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return GetEnumerator()
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Public NotInheritable Class ManagementObjectEnumerator
             Implements IEnumerator, IDisposable
