@@ -16,16 +16,16 @@ Public Class ComputerHardwareInfo
     Private Sub worker_DoWork(sender As Object, e As DoWorkEventArgs) Handles worker.DoWork
         Dim wmi As New EvaluationKind
         e.Result = New OperationCompletedEventArgs With {
-            .ProcessorName = wmi.GetGraphicsCardName("Win32_Processor", "Name"),
-            .ProcessorCores = wmi.GetGraphicsCardName("Win32_Processor", "NumberOfCores"),
-            .ProcessorCurrentClockSpeed = wmi.GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed"),
-            .ProcessorMaxClockSpeed = wmi.GetGraphicsCardName("Win32_Processor", "MaxClockSpeed"),
-            .ProcessorThread = wmi.GetGraphicsCardName("Win32_Processor", "ThreadCount"),
-            .ProcessorNumberOfLog = wmi.GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors"),
-            .SpeedOfRAM = wmi.GetGraphicsCardName("Win32_PhysicalMemory", "Speed"),
-            .MAXREFRATE = wmi.GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate"),
-            .MonitorType = wmi.GetGraphicsCardName("Win32_DesktopMonitor", "Caption"),
-            .GraphicsCard1 = wmi.GetGraphicsCardName("Win32_DisplayControllerConfiguration", "Caption")}
+            .ProcessorName = wmi.GetWmiValue("Win32_Processor", "Name"),
+            .ProcessorCores = wmi.GetWmiValue("Win32_Processor", "NumberOfCores"),
+            .ProcessorCurrentClockSpeed = wmi.GetWmiValue("Win32_Processor", "CurrentClockSpeed"),
+            .ProcessorMaxClockSpeed = wmi.GetWmiValue("Win32_Processor", "MaxClockSpeed"),
+            .ProcessorThread = wmi.GetWmiValue("Win32_Processor", "ThreadCount"),
+            .ProcessorLogicalProcessors = wmi.GetWmiValue("Win32_Processor", "NumberOfLogicalProcessors"),
+            .SpeedOfRAM = wmi.GetWmiValue("Win32_PhysicalMemory", "Speed"),
+            .MaxRefreshRate = wmi.GetWmiValue("Win32_VideoController", "MaxRefreshRate"),
+            .MonitorType = wmi.GetWmiValue("Win32_DesktopMonitor", "Caption"),
+            .GraphicsCard = wmi.GetWmiValue("Win32_DisplayControllerConfiguration", "Caption")}
     End Sub
 
     Private Sub worker_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles worker.RunWorkerCompleted
@@ -40,10 +40,10 @@ Public Class ComputerHardwareInfo
         Public Property ProcessorCurrentClockSpeed As String
         Public Property ProcessorMaxClockSpeed As String
         Public Property ProcessorThread As String
-        Public Property ProcessorNumberOfLog As String
+        Public Property ProcessorLogicalProcessors As String
         Public Property SpeedOfRAM As String
-        Public Property MAXREFRATE As String
+        Public Property MaxRefreshRate As String
         Public Property MonitorType As String
-        Public Property GraphicsCard1 As String
+        Public Property GraphicsCard As String
     End Class
 End Class

@@ -54,18 +54,18 @@ End Class
 
 Public Class EvaluationKind
 
-    Public Function GetGraphicsCardName(w32 As String, data As String) As String
-        Dim GraphicsCardName As String = String.Empty
+    Public Function GetWmiValue(wmiClass As String, propertyName As String) As String
+        Dim value As String = String.Empty
         Try
-            ' w32 is used as the WMI class name in the query, and every property of each instance
-            ' is fetched.
-            Using searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM " & w32), results As ManagementObjectCollection = searcher.Get()
+            ' wmiClass is used as the WMI class name in the query, and every property of each
+            ' instance is fetched.
+            Using searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM " & wmiClass), results As ManagementObjectCollection = searcher.Get()
                 For Each obj As ManagementObject In results
                     Using obj
-                        GraphicsCardName = Convert.ToString(obj.GetPropertyValue(data))
+                        value = Convert.ToString(obj.GetPropertyValue(propertyName))
                         ' Stops at the first instance with a non-empty value, so with several adapters
                         ' only the first one listed is reported; empty values keep the loop going.
-                        If Not String.IsNullOrEmpty(GraphicsCardName) Then Exit For
+                        If Not String.IsNullOrEmpty(value) Then Exit For
                     End Using
                 Next
             End Using
@@ -74,6 +74,6 @@ Public Class EvaluationKind
             ' returned.
             MessageBox.Show(ex.Message)
         End Try
-        Return GraphicsCardName
+        Return value
     End Function
 End Class

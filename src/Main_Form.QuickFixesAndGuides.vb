@@ -209,9 +209,9 @@ Partial Public Class Main_Form
         ' An empty clock speed fails to convert; that label then keeps its text.
         On Error Resume Next
 
-        Dim Aj As New EvaluationKind
+        Dim wmi As New EvaluationKind
 
-        processor_Currentclockspeed.Text = Aj.GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed") / 1000 & " GHz"
+        processor_Currentclockspeed.Text = wmi.GetWmiValue("Win32_Processor", "CurrentClockSpeed") / 1000 & " GHz"
 
         memory_availableRAM.Text = Math.Round(My.Computer.Info.AvailablePhysicalMemory / 1048576, 0) & " MB"
     End Sub
@@ -235,25 +235,25 @@ Partial Public Class Main_Form
     ''' only fixed class names. With no instance, or only empty values, the result is an empty
     ''' string.
     ''' </summary>
-    Public Function GetGraphicsCardName(w32 As String, data As String) As String
+    Public Function GetWmiValue(wmiClass As String, propertyName As String) As String
 
 
-        Dim Message As String = ""
+        Dim value As String = ""
 
         Try
 
 
-            Using OS As New ManagementObjectSearcher("SELECT * FROM " & w32), results As ManagementObjectCollection = OS.Get
+            Using searcher As New ManagementObjectSearcher("SELECT * FROM " & wmiClass), results As ManagementObjectCollection = searcher.Get
 
                 For Each obj In results
                     Using obj
 
-                        Message = Convert.ToString(obj.GetPropertyValue(data))
+                        value = Convert.ToString(obj.GetPropertyValue(propertyName))
 
                         ' Stops at the first non-empty value, so only one instance is reported for classes
                         ' with several. With two memory modules, the capacity shown is that of the first
                         ' module found.
-                        If (Not String.IsNullOrEmpty(Message)) Then
+                        If (Not String.IsNullOrEmpty(value)) Then
                             Exit For
                         End If
                     End Using
@@ -269,7 +269,7 @@ Partial Public Class Main_Form
 
         End Try
 
-        Return Message
+        Return value
 
     End Function
 
@@ -282,24 +282,24 @@ Partial Public Class Main_Form
         ' As in CHI_OperationCompleted, a label whose value fails to convert keeps its text.
         On Error Resume Next
 
-        processor_name.Text = GetGraphicsCardName("Win32_Processor", "Name")
-        processor_cores.Text = GetGraphicsCardName("Win32_Processor", "NumberOfCores")
+        processor_name.Text = GetWmiValue("Win32_Processor", "Name")
+        processor_cores.Text = GetWmiValue("Win32_Processor", "NumberOfCores")
         ' The division converts the string result to a number, so an empty result raises a
         ' conversion error here. CurrentClockSpeed is in MHz, so 3600 / 1000 gives "3.6 GHz".
-        processor_Currentclockspeed.Text = GetGraphicsCardName("Win32_Processor", "CurrentClockSpeed") / 1000 & " GHz"
-        processor_Maxclockspeed.Text = GetGraphicsCardName("Win32_Processor", "MaxClockSpeed") / 1000 & " GHz"
-        processor_Thread.Text = GetGraphicsCardName("Win32_Processor", "ThreadCount")
-        processor_LogicalProcessors.Text = GetGraphicsCardName("Win32_Processor", "NumberOfLogicalProcessors")
+        processor_Currentclockspeed.Text = GetWmiValue("Win32_Processor", "CurrentClockSpeed") / 1000 & " GHz"
+        processor_Maxclockspeed.Text = GetWmiValue("Win32_Processor", "MaxClockSpeed") / 1000 & " GHz"
+        processor_Thread.Text = GetWmiValue("Win32_Processor", "ThreadCount")
+        processor_LogicalProcessors.Text = GetWmiValue("Win32_Processor", "NumberOfLogicalProcessors")
         ' The total of all modules, in bytes; dividing by 1048576 (1024 × 1024) gives MB. For
         ' example, 8589934592 / 1048576 = 8192 MB.
         memory_totalram.Text = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1048576, 0) & " MB"
-        memory_Speed.Text = GetGraphicsCardName("Win32_PhysicalMemory", "Speed") & " MHz"
+        memory_Speed.Text = GetWmiValue("Win32_PhysicalMemory", "Speed") & " MHz"
         ' Available memory is in bytes. Rounding to zero decimals keeps the label whole, so
         ' 4294967296 bytes shows as 4096 MB.
         memory_availableRAM.Text = Math.Round(My.Computer.Info.AvailablePhysicalMemory / 1048576, 0) & " MB"
-        Display_Graphicscard.Text = GetGraphicsCardName("Win32_DisplayControllerConfiguration", "Caption")
-        Display_monitortype.Text = GetGraphicsCardName("Win32_DesktopMonitor", "Caption")
-        MaxRefreshRate.Text = GetGraphicsCardName("Win32_VideoController", "MaxRefreshRate")
+        Display_Graphicscard.Text = GetWmiValue("Win32_DisplayControllerConfiguration", "Caption")
+        Display_monitortype.Text = GetWmiValue("Win32_DesktopMonitor", "Caption")
+        MaxRefreshRate.Text = GetWmiValue("Win32_VideoController", "MaxRefreshRate")
 
     End Sub
 

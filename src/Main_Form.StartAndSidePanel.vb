@@ -234,13 +234,13 @@ Partial Public Class Main_Form
         processor_Currentclockspeed.Text = Math.Round(e.ProcessorCurrentClockSpeed / (1000), 1) & " Ghz"
         processor_Maxclockspeed.Text = Math.Round(e.ProcessorMaxClockSpeed / (1000), 1) & " Ghz"
         processor_Thread.Text = e.ProcessorThread
-        processor_LogicalProcessors.Text = e.ProcessorNumberOfLog
+        processor_LogicalProcessors.Text = e.ProcessorLogicalProcessors
         memory_totalram.Text = (Math.Round(My.Computer.Info.TotalPhysicalMemory / (1024 ^ 2), 0) & " MB")
         memory_availableRAM.Text = (Math.Round(My.Computer.Info.AvailablePhysicalMemory / (1024 ^ 2), 0) & " MB")
         memory_Speed.Text = (e.SpeedOfRAM & " MHz")
-        MaxRefreshRate.Text = e.MAXREFRATE
+        MaxRefreshRate.Text = e.MaxRefreshRate
         Display_monitortype.Text = e.MonitorType
-        Display_Graphicscard.Text = e.GraphicsCard1
+        Display_Graphicscard.Text = e.GraphicsCard
     End Sub
 #End Region
 #Region "Call of Sub from Main_Form_Designer"

@@ -39,7 +39,7 @@ Public Class MainFormTests
                          Dim screen = Windows.Forms.Screen.PrimaryScreen.Bounds
                          Assert.Equal(screen.Width & " x " & screen.Height, form.display_resolution.Text)
                      End Sub)
-        Assert.Equal("", New EvaluationKind().GetGraphicsCardName("Win32_Processor", "L2CacheSize"))
+        Assert.Equal("", New EvaluationKind().GetWmiValue("Win32_Processor", "L2CacheSize"))
     End Sub
 
     <Fact>
