@@ -92,7 +92,7 @@ Partial Public Class Main_Form
         Balloon()
     End Sub
 
-    Public Sub appswitcher_Click(sender As Object, e As EventArgs) Handles officedocsdonotopen.Click
+    Public Sub officedocsdonotopen_Click(sender As Object, e As EventArgs) Handles officedocsdonotopen.Click
         On Error Resume Next
         ' S-1-15-2-1 is the well-known SID for ALL APPLICATION PACKAGES. The (OI)(CI)RX grant
         ' gives read and execute that is inherited by files and subfolders. Both Office folders

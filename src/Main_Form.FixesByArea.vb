@@ -46,19 +46,19 @@ Partial Public Class Main_Form
     Public Sub SomethingHappened_Click(sender As Object, e As EventArgs) Handles StartMenuDoesNTOpen.Click, reregisterapps.Click, SomethingHappened.Click
         Try
             My.Computer.FileSystem.CreateDirectory("C:\UWT")
-            ' StringOne becomes a batch file that starts a second, elevated PowerShell with RunAs,
+            ' batchText becomes a batch file that starts a second, elevated PowerShell with RunAs,
             ' which runs the re-registration script. In a VB literal "" stands for one quote, so
             ' """" writes two quote characters into the batch line. Those two keep the script path
             ' quoted inside the outer quoted -Command argument.
-            Dim StringOne As String = "@ECHO OFF" & Environment.NewLine & "PowerShell.exe -NoProfile -Command " & Chr(34) & "& {Start-Process PowerShell.exe -ArgumentList '-NoProfile -ExecutionPolicy Bypass -File """"C:\UWT\Script1.ps1""""' -Verb RunAs}" & Chr(34)
+            Dim batchText As String = "@ECHO OFF" & Environment.NewLine & "PowerShell.exe -NoProfile -Command " & Chr(34) & "& {Start-Process PowerShell.exe -ArgumentList '-NoProfile -ExecutionPolicy Bypass -File """"C:\UWT\Script1.ps1""""' -Verb RunAs}" & Chr(34)
             ' PowerShell expands $($_.InstallLocation) for each package, so every installed AppX
             ' package is registered again from the AppXManifest.xml in its own install folder.
-            Dim StringTwo As String = "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register " & Chr(34) & "$($_.InstallLocation)\AppXManifest.xml" & Chr(34) & "}"
-            My.Computer.FileSystem.WriteAllText("C:\UWT\script.bat", StringOne, False)
+            Dim scriptText As String = "Get-AppXPackage | Foreach {Add-AppxPackage -DisableDevelopmentMode -Register " & Chr(34) & "$($_.InstallLocation)\AppXManifest.xml" & Chr(34) & "}"
+            My.Computer.FileSystem.WriteAllText("C:\UWT\script.bat", batchText, False)
             ' The script is written as script1.ps1 and started as Script1.ps1, and the batch is
             ' written as script.bat and started as Script.bat. Windows paths ignore case, so these
             ' names refer to the same files.
-            My.Computer.FileSystem.WriteAllText("C:\UWT\script1.ps1", StringTwo, False)
+            My.Computer.FileSystem.WriteAllText("C:\UWT\script1.ps1", scriptText, False)
             ' Process.Start returns once the batch has started and does not wait for the elevated
             ' script. No Balloon is shown here.
             Process.Start("C:\UWT\Script.bat")

@@ -156,13 +156,13 @@ Partial Public Class Main_Form
         Dim scope As ManagementScope
         scope = New ManagementScope(New ManagementPath("\\" & computerName & "\root\cimv2:" & [class]))
 
-        Dim collection1 As ManagementObjectCollection
+        Dim resolutions As ManagementObjectCollection
         Using searcher As New ManagementObjectSearcher("select * from " & [class])
             searcher.Scope = scope
-            collection1 = searcher.Get()
+            resolutions = searcher.Get()
         End Using
         Dim vidSettings As New List(Of ManagementObject)
-        For Each singleVidSetting In collection1
+        For Each singleVidSetting In resolutions
             vidSettings.Add(DirectCast(singleVidSetting, ManagementObject))
         Next singleVidSetting
 
@@ -216,10 +216,10 @@ Partial Public Class Main_Form
         CHI.GetHardwareInfo()
 
         ListBox1.Items.AddRange(SupportedScrnSizes.GetSizesAsStrings(""))
-        Dim gAllScreenSizes As String() = SupportedScrnSizes.GetSizesAsStrings("")
+        Dim screenSizes As String() = SupportedScrnSizes.GetSizesAsStrings("")
         ' Takes the last entry of the list. An empty list would raise an error, which On Error
         ' Resume Next skips.
-        display_resolution.Text = gAllScreenSizes(gAllScreenSizes.Length - 1)
+        display_resolution.Text = screenSizes(screenSizes.Length - 1)
 
     End Sub
     ''' <summary>
@@ -398,7 +398,7 @@ Partial Public Class Main_Form
             MsgBox(ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace & Environment.NewLine & Environment.NewLine & "请向 Contoso Support 报告此情况！", MsgBoxStyle.Critical)
         End Try
     End Sub
-    Public Sub ResetFolderViewSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WerMgrorWerFault.Click
+    Public Sub WerMgrorWerFault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WerMgrorWerFault.Click
         Process.Start("mdsched")
     End Sub
     Public Sub FixFolderOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixFolderOptions.Click
