@@ -36,7 +36,7 @@ Partial Public Class Main_Form
         ' The folder is renamed rather than deleted, so the old contents stay in
         ' SoftwareDistribution.bck. If a folder with that name already exists, ren fails and
         ' SoftwareDistribution stays where it is.
-        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", 0, True)
+        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", vbHide, True)
         Shell("net start wuauserv", vbMinimizedFocus)
         Balloon()
     End Sub

@@ -339,21 +339,21 @@ Partial Public Class Main_Form
 
     ''' <summary>
     ''' The cmd.exe /c prefix lets callers use shell built-ins such as ren, RD and start, and have
-    ''' %variables% expanded, which Shell alone does not do. The integer is the Shell window style:
-    ''' 0 hides the window and 1 shows it with focus. ShouldStop makes the call wait until cmd
-    ''' exits.
+    ''' %variables% expanded, which Shell alone does not do. WindowStyle is the Shell window
+    ''' style: vbHide hides the window and vbNormalFocus shows it with focus. ShouldStop makes the
+    ''' call wait until cmd exits.
     ''' </summary>
-    Private Sub RunInCMD(Command As String, AppWinStyle As Int32, ShouldStop As Boolean)
+    Private Sub RunInCMD(Command As String, WindowStyle As AppWinStyle, ShouldStop As Boolean)
 
 
-        Shell("cmd.exe /c " + Command, AppWinStyle, ShouldStop)
+        Shell("cmd.exe /c " + Command, WindowStyle, ShouldStop)
 
     End Sub
     Private Sub MultipleEntriesFix1_Click(sender As Object, e As EventArgs) Handles MultipleEntriesFix1.Click
 
         ' start returns as soon as OneDrive is launched, so the wait covers only the launch, not
         ' the reset. The balloon can appear before OneDrive has finished.
-        RunInCMD("start /max /d ""%localappdata%\Microsoft\OneDrive"" onedrive.exe /reset", 0, True)
+        RunInCMD("start /max /d ""%localappdata%\Microsoft\OneDrive"" onedrive.exe /reset", vbHide, True)
 
         Balloon()
 
@@ -378,11 +378,11 @@ Partial Public Class Main_Form
 
         ' Both policy folders are removed, with each step waited on, before gpupdate runs. This
         ' way gpupdate rebuilds policy without the old files.
-        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicyUsers""", 1, True)
+        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicyUsers""", vbNormalFocus, True)
 
-        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicy""", 1, True)
+        RunInCMD("RD /S /Q ""%WinDir%\System32\GroupPolicy""", vbNormalFocus, True)
 
-        RunInCMD("gpupdate /force", 1, True)
+        RunInCMD("gpupdate /force", vbNormalFocus, True)
 
         Balloon()
 
@@ -402,13 +402,13 @@ Partial Public Class Main_Form
 
         ' cryptsvc is stopped first because it keeps Catroot2 in use, and the rename fails while
         ' the service holds it.
-        RunInCMD("net stop cryptsvc", 1, True)
+        RunInCMD("net stop cryptsvc", vbNormalFocus, True)
 
         ' If oldcatroot2 already exists from an earlier run, ren fails and Catroot2 stays in
         ' place.
-        RunInCMD("ren %systemroot%\System32\Catroot2 oldcatroot2", 1, True)
+        RunInCMD("ren %systemroot%\System32\Catroot2 oldcatroot2", vbNormalFocus, True)
 
-        RunInCMD("net start cryptsvc", 1, True)
+        RunInCMD("net start cryptsvc", vbNormalFocus, True)
 
         Balloon()
 
@@ -463,9 +463,9 @@ Partial Public Class Main_Form
         ' Ownership is taken first so the rename is allowed. A sru.old left from an earlier run
         ' makes the rename fail.
         Shell("net stop DPS", AppWinStyle.Hide, True)
-        RunInCMD("takeown /F C:\Windows\System32\sru", 0, True)
+        RunInCMD("takeown /F C:\Windows\System32\sru", vbHide, True)
 
-        RunInCMD("ren C:\Windows\System32\sru sru.old", 0, True)
+        RunInCMD("ren C:\Windows\System32\sru sru.old", vbHide, True)
         Shell("net start DPS", AppWinStyle.Hide, True)
 
         Balloon()
@@ -473,7 +473,7 @@ Partial Public Class Main_Form
     End Sub
 
     Private Sub ResetWMIRepository_Click(sender As Object, e As EventArgs) Handles ResetWMIRepository.Click
-        RunInCMD("winmgmt /resetrepository", 0, True)
+        RunInCMD("winmgmt /resetrepository", vbHide, True)
 
         Balloon()
     End Sub
@@ -668,7 +668,7 @@ Partial Public Class Main_Form
 
         Shell("net stop wuauserv", AppWinStyle.MinimizedFocus, True)
 
-        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", 0, True)
+        RunInCMD("cmd.exe /c ren C:\Windows\SoftwareDistribution SoftwareDistribution.bck", vbHide, True)
         Shell("net start wuauserv", AppWinStyle.MinimizedFocus)
 
 
