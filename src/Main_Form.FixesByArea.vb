@@ -11,7 +11,7 @@ Partial Public Class Main_Form
         ' always shown.
         Shell("net stop wuauserv", vbHide, True)
         Shell("net stop AeLookupSvc", vbHide, True)
-        My.Computer.FileSystem.DeleteFile("C:\Windows\SoftwareDistribution\DataStore\Logs\edb.log", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+        FileIO.FileSystem.DeleteFile("C:\Windows\SoftwareDistribution\DataStore\Logs\edb.log", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Shell("net start wuauserv", vbHide)
         Shell("net start AeLookupSvc", vbHide)
         Balloon()

@@ -64,8 +64,13 @@ Public Class CommandFixTests
     <Fact>
     Public Sub ClearWindowsUpdateHistoryStopsBothServicesBeforeItGoesOn()
         WithMainForm(Sub(form)
+                         Dim logs = Directory.CreateDirectory(Path.Combine("C:", "Windows", "SoftwareDistribution", "DataStore", "Logs")).FullName
+                         File.WriteAllText(Path.Combine(logs, "edb.log"), "")
+                         File.WriteAllText(Path.Combine(logs, "edb.chk"), "")
                          Assert.Equal({Success}, Click(form, form.ClearWindowsUpdateHistory))
                          Assert.Equal({"net stop wuauserv", "net stop AeLookupSvc"}, StandInLines(4).Take(2))
+                         Assert.False(File.Exists(Path.Combine(logs, "edb.log")))
+                         Assert.True(File.Exists(Path.Combine(logs, "edb.chk")))
                      End Sub)
     End Sub
 
